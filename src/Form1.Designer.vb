@@ -1,3 +1,4 @@
+<Microsoft.VisualBasic.CompilerServices.DesignerGenerated>
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -51,5 +52,44 @@ Partial Class Form1
     Friend WithEvents mnuSync As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTrigger As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+
+    Private Sub InitializeComponent()
+        MenuStrip1 = New MenuStrip
+        FileToolStripMenuItem = MenuStrip1.Items.Add("File")
+        mnuTools = MenuStrip1.Items.Add("Tools")
+        mnuHelp = MenuStrip1.Items.Add("Help")
+        With FileToolStripMenuItem.DropDownItems
+            mnuNew = .Add("New") : mnuOpen = .Add("Open") : mnuSave = .Add("Save") : mnuSaveAs = .Add("Save As")
+            ToolStripMenuItem1 = .Add("-") : mnuExit = .Add("Exit")
+        End With
+        With mnuTools.DropDownItems
+            mnuTTL = .Add("TTL") : mnuLatch = .Add("Latch") : mnuMom = .Add("Mom")
+            ToolStripSeparator5 = .Add("-") : mnuRun = .Add("Run") : mnuLoopEn = .Add("Loop")
+            mnuReturn = .Add("Return") : mnuSync = .Add("Sync") : mnuTrigger = .Add("Trigger")
+        End With
+        ToolStrip1 = New ToolStrip
+        With ToolStrip1.Items
+            cmdNew = .Add("New") : cmdOpen = .Add("Open") : cmdSave = .Add("Save")
+            ToolStripSeparator1 = .Add("-") : cmdONOFF = .Add("On/Off") : cmdDownload = .Add("Download")
+            ToolStripSeparator2 = .Add("-") : cmdTTL = .Add("TTL") : cmdLatch = .Add("Latch") : cmdMom = .Add("Mom")
+            ToolStripSeparator3 = .Add("-") : cmdPlay = .Add("Play") : cmdLoop = .Add("Loop") : cmdTO = .Add("TO")
+            ToolStripSeparator4 = .Add("-") : cmdReturn = .Add("Return")
+        End With
+        cmd1 = New Button : cmd2 = New Button : cmd3 = New Button : cmd4 = New Button
+        cmd5 = New Button : cmd6 = New Button : cmd7 = New Button : cmd8 = New Button
+        lblTrigger = New Label With {.Text = "Trigger"}
+        lblSync = New Label With {.Text = "Sync"}
+        Panel1 = New FlowLayoutPanel With {.Dock = DockStyle.Fill}
+        Panel1.Controls.AddRange({cmd1, cmd2, cmd3, cmd4, cmd5, cmd6, cmd7, cmd8, lblTrigger, lblSync})
+        For valve = 1 To 8
+            Panel1.Controls(valve - 1).Text = valve
+        Next
+        niVC3 = New NotifyIcon With {.Text = "VC3", .Icon = Icon, .Visible = True}
+        OFD1 = New OpenFileDialog
+        SFD1 = New SaveFileDialog
+        Controls.AddRange({Panel1, ToolStrip1, MenuStrip1})
+        Text = "VC3"
+        ClientSize = New Size(660, 120)
+    End Sub
 
 End Class

@@ -17,8 +17,8 @@ Partial Class Form1
         For Each item In {mnuTTL, mnuLatch, mnuMom, mnuLoopEn, mnuReturn, mnuSync, mnuTrigger, cmdTTL, cmdLatch, cmdMom, cmdLoop, cmdReturn}
             item.Checked = Setup.Contains(item.Text)
         Next
-        For Each valve As Control In Panel1.Controls
-            valve.BackColor = If(Setup.Contains(valve.Text), Color.Lime, SystemColors.Control)
+        For Each item As Control In Panel1.Controls
+            item.BackColor = If(Setup.Contains(item.Text), Color.Lime, SystemColors.Control)
         Next
     End Sub
 
